@@ -7,6 +7,7 @@ Public Class Form1
         ' Label1.
         CheckBox1.Checked = True
         Label1.Text = ""
+        Label2.Text = ""
         ' Label2 stays hidden and only stores the last query for the "last;" keyword.
         Label2.Hide()
         ' This check only warns; searching is still allowed offline.
@@ -27,7 +28,7 @@ Public Class Form1
             MsgBox("Please enter text")
         Else
             If CheckBox2.Checked = True Then
-                If TextBox1.Text.Contains("www.") Then
+                If TextBox1.Text.Contains("www.") And Not TextBox1.Text.Trim().Contains(" ") Then
                     RadioButton8.Checked = True
                 ElseIf TextBox1.Text.Contains("video ") Or TextBox1.Text.Contains(" video") Or TextBox1.Text.Contains(" video ") Then
                     RadioButton3.Checked = True
@@ -50,76 +51,46 @@ Public Class Form1
                 End If
             End If
 
-            ' Each branch swaps spaces for the site's separator, opens the address, then swaps
-            ' back so the label shows readable text. Nothing else is encoded. A typed separator
-            ' also turns into a space, e.g. "c++ tips" becomes "c+++tips" and then "c   tips".
+            ' Each branch opens the site's address with the text encoded. Wikipedia and Times of
+            ' India first swap spaces for their separator and swap back after, so the label shows
+            ' readable text; a separator typed there also turns into a space.
             If RadioButton1.Checked = True Then
-                If TextBox1.Text.Contains(" ") Then
-                    TextBox1.Text = TextBox1.Text.Replace(" ", "+")
-                End If
-                Process.Start("https://www.google.co.in/search?hl=en&newwindow=1&tbo=d&site=&source=hp&q=" + TextBox1.Text)
-                If TextBox1.Text.Contains("+") Then
-                    TextBox1.Text = TextBox1.Text.Replace("+", " ")
-                End If
+                Process.Start("https://www.google.co.in/search?hl=en&newwindow=1&tbo=d&site=&source=hp&q=" + Net.WebUtility.UrlEncode(TextBox1.Text))
 
             ElseIf RadioButton2.Checked = True Then
-                If TextBox1.Text.Contains(" ") Then
-                    TextBox1.Text = TextBox1.Text.Replace(" ", "+")
-                End If
-                Process.Start("http://www.google.co.in/search?hl=en&newwindow=1&site=imghp&tbm=isch&source=hp&biw=1366&bih=664&q=" + TextBox1.Text)
-                If TextBox1.Text.Contains("+") Then
-                    TextBox1.Text = TextBox1.Text.Replace("+", " ")
-                End If
+                Process.Start("http://www.google.co.in/search?hl=en&newwindow=1&site=imghp&tbm=isch&source=hp&biw=1366&bih=664&q=" + Net.WebUtility.UrlEncode(TextBox1.Text))
 
             ElseIf RadioButton3.Checked = True Then
-                If TextBox1.Text.Contains(" ") Then
-                    TextBox1.Text = TextBox1.Text.Replace(" ", "+")
-                End If
-                Process.Start("https://www.youtube.com/results?search_query=" + TextBox1.Text)
-                If TextBox1.Text.Contains("+") Then
-                    TextBox1.Text = TextBox1.Text.Replace("+", " ")
-                End If
+                Process.Start("https://www.youtube.com/results?search_query=" + Net.WebUtility.UrlEncode(TextBox1.Text))
 
             ElseIf RadioButton4.Checked = True Then
                 If TextBox1.Text.Contains(" ") Then
                     ' Article titles use underscores, e.g. "New Delhi" becomes "New_Delhi".
                     TextBox1.Text = TextBox1.Text.Replace(" ", "_")
                 End If
-                Process.Start("http://en.wikipedia.org/wiki/" + TextBox1.Text)
+                Process.Start("http://en.wikipedia.org/wiki/" + Net.WebUtility.UrlEncode(TextBox1.Text))
                 If TextBox1.Text.Contains("_") Then
                     TextBox1.Text = TextBox1.Text.Replace("_", " ")
                 End If
 
             ElseIf RadioButton5.Checked = True Then
-                If TextBox1.Text.Contains(" ") Then
-                    TextBox1.Text = TextBox1.Text.Replace(" ", "+")
-                End If
-                Process.Start("http://www.google.co.in/cse?cx=YOUR_CSE_ID&ie=UTF-8&q=" + TextBox1.Text)
-                If TextBox1.Text.Contains("+") Then
-                    TextBox1.Text = TextBox1.Text.Replace("+", " ")
-                End If
+                Process.Start("http://www.google.co.in/cse?cx=YOUR_CSE_ID&ie=UTF-8&q=" + Net.WebUtility.UrlEncode(TextBox1.Text))
 
             ElseIf RadioButton6.Checked = True Then
-                If TextBox1.Text.Contains(" ") Then
-                    TextBox1.Text = TextBox1.Text.Replace(" ", "+")
-                End If
-                Process.Start("http://www.answers.com/search?q=" + TextBox1.Text)
-                If TextBox1.Text.Contains("+") Then
-                    TextBox1.Text = TextBox1.Text.Replace("+", " ")
-                End If
+                Process.Start("http://www.answers.com/search?q=" + Net.WebUtility.UrlEncode(TextBox1.Text))
 
             ElseIf RadioButton7.Checked = True Then
                 If TextBox1.Text.Contains(" ") Then
                     ' Topic paths use hyphens, e.g. "stock market" becomes "stock-market".
                     TextBox1.Text = TextBox1.Text.Replace(" ", "-")
                 End If
-                Process.Start("http://timesofindia.indiatimes.com/topic/" + TextBox1.Text)
+                Process.Start("http://timesofindia.indiatimes.com/topic/" + Net.WebUtility.UrlEncode(TextBox1.Text))
                 If TextBox1.Text.Contains("-") Then
                     TextBox1.Text = TextBox1.Text.Replace("-", " ")
                 End If
 
             ElseIf RadioButton8.Checked = True Then
-                If TextBox1.Text.Contains("www.") Then
+                If TextBox1.Text.Contains("www.") Or TextBox1.Text.Contains("://") Then
                     Process.Start(TextBox1.Text)
                 Else
                     Process.Start("www." + TextBox1.Text)

@@ -33,6 +33,7 @@ Public Class SearchTests
 
     <Theory>
     <InlineData("RadioButton1", "abc def", "https://www.google.co.in/search?hl=en&newwindow=1&tbo=d&site=&source=hp&q=abc+def")>
+    <InlineData("RadioButton1", "c++ & c# tips", "https://www.google.co.in/search?hl=en&newwindow=1&tbo=d&site=&source=hp&q=c%2B%2B+%26+c%23+tips")>
     <InlineData("RadioButton2", "taj mahal", "http://www.google.co.in/search?hl=en&newwindow=1&site=imghp&tbm=isch&source=hp&biw=1366&bih=664&q=taj+mahal")>
     <InlineData("RadioButton3", "2002 riots", "https://www.youtube.com/results?search_query=2002+riots")>
     <InlineData("RadioButton4", "New Delhi", "http://en.wikipedia.org/wiki/New_Delhi")>
@@ -41,6 +42,7 @@ Public Class SearchTests
     <InlineData("RadioButton7", "stock market", "http://timesofindia.indiatimes.com/topic/stock-market")>
     <InlineData("RadioButton8", "example.com", "www.example.com")>
     <InlineData("RadioButton8", "www.example.com", "www.example.com")>
+    <InlineData("RadioButton8", "https://example.com", "https://example.com")>
     Public Sub SearchWithSmartAppOffOpensTheChosenSitesAddress(site As String, text As String, address As String)
         Control("CheckBox2").Checked = False
         Control(site).Checked = True
@@ -53,6 +55,7 @@ Public Class SearchTests
     <InlineData("new delhi wiki", "http://en.wikipedia.org/wiki/new_delhi_wiki")>
     <InlineData("abc song download", "http://www.google.co.in/cse?cx=YOUR_CSE_ID&ie=UTF-8&q=abc+song+download")>
     <InlineData("www.example.com", "www.example.com")>
+    <InlineData("what is www.example.com", "https://www.google.co.in/search?hl=en&newwindow=1&tbo=d&site=&source=hp&q=what+is+www.example.com")>
     <InlineData("cricket news", "http://timesofindia.indiatimes.com/topic/cricket-news")>
     Public Sub SmartAppKeywordsPickTheSite(text As String, address As String)
         Assert.Equal({address}, Search(text))
