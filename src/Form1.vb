@@ -24,7 +24,7 @@ Public Class Form1
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
         ' Only empty text is rejected; text of spaces alone still goes through.
-        If TextBox1.Text.Length = "0" Then
+        If TextBox1.Text.Length = 0 Then
             MsgBox("Please enter text")
         Else
             If CheckBox2.Checked = True Then
